@@ -31,22 +31,28 @@ Public Class frmMain
         If rdbHex.Checked = True Then
 
             ' Each box must hold hexadecimal digits, so "FF" gives 255. Convert.ToInt32 throws on
-            ' empty or non-hex text.
-            txtROne.Text = Int(Convert.ToInt32(txtOne.Text, 16))
-            txtRTwo.Text = Int(Convert.ToInt32(txtTwo.Text, 16))
-            txtRThree.Text = Int(Convert.ToInt32(txtThree.Text, 16))
+            ' empty or non-hex text, and the error is shown as in the RGB branch.
+            Try
+                txtROne.Text = Int(Convert.ToInt32(txtOne.Text, 16))
+                txtRTwo.Text = Int(Convert.ToInt32(txtTwo.Text, 16))
+                txtRThree.Text = Int(Convert.ToInt32(txtThree.Text, 16))
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                MessageBox.Show("The value is not hexadecimal!", "Hexadecimal error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                txtOne.Clear()
+                txtTwo.Clear()
+                txtThree.Clear()
+            End Try
 
         Else
 
-            ' IsNumeric guards the decimal branch only. And evaluates all three tests, with no
+            ' Each box must hold a whole number from 0 to 255. And evaluates all three tests, with no
             ' short-circuit.
-            If IsNumeric(txtOne.Text) And IsNumeric(txtTwo.Text) And IsNumeric(txtThree.Text) Then
+            If Byte.TryParse(txtOne.Text, Nothing) And Byte.TryParse(txtTwo.Text, Nothing) And Byte.TryParse(txtThree.Text, Nothing) Then
 
-                ' Hex adds no leading zero and sets no range limit, so 10 gives "A" and 300 gives
-                ' "12C".
-                txtROne.Text = Hex(txtOne.Text)
-                txtRTwo.Text = Hex(txtTwo.Text)
-                txtRThree.Text = Hex(txtThree.Text)
+                ' Two hex digits a channel, so 10 gives "0A".
+                txtROne.Text = Hex(txtOne.Text).PadLeft(2, "0"c)
+                txtRTwo.Text = Hex(txtTwo.Text).PadLeft(2, "0"c)
+                txtRThree.Text = Hex(txtThree.Text).PadLeft(2, "0"c)
 
             Else
                 MessageBox.Show("The value is not numeric!", "Numeric error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -72,28 +72,36 @@ Public Class frmMainTests
     Public Sub ConvertsRgbToHexadecimal()
         Click("rdbRGB")
         Calculate("255", "128", "10")
-        Assert.Equal({"FF", "80", "A"}, Texts("txtROne", "txtRTwo", "txtRThree"))
+        Assert.Equal({"FF", "80", "0A"}, Texts("txtROne", "txtRTwo", "txtRThree"))
     End Sub
 
-    <Fact>
-    Public Sub RgbThatIsNotNumericShowsTheErrorAndClearsOnlyTheInputs()
-        Click("rdbRGB")
-        Calculate("255", "128", "10")
+    ' A message box is modal, so a timer reads and closes it while the click waits.
+    Private Shared Function MessageShownBy(ByVal action As Action) As String
         Dim shown As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Numeric error")
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text.EndsWith(" error"))
                                    If box Is Nothing Then Return
                                    timer.Stop()
                                    ' Mono's message box keeps its text in this field.
-                                   shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                   shown = box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                                    box.Close()
                                End Sub
         timer.Start()
-        Calculate("1", "x1", "3")
-        Assert.Equal("The value is not numeric!", shown)
+        action()
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub InputThatIsNotANumberShowsTheErrorAndClearsOnlyTheInputs()
+        Assert.Equal("Hexadecimal error: The value is not hexadecimal!", MessageShownBy(Sub() Calculate("", "80", "0A")))
+        Assert.Equal("Hexadecimal error: The value is not hexadecimal!", MessageShownBy(Sub() Calculate("FF", "G1", "0A")))
         Assert.Equal({"", "", ""}, Texts("txtOne", "txtTwo", "txtThree"))
-        Assert.Equal({"FF", "80", "A"}, Texts("txtROne", "txtRTwo", "txtRThree"))
+        Click("rdbRGB")
+        Calculate("255", "128", "10")
+        Assert.Equal("Numeric error: The value is not numeric!", MessageShownBy(Sub() Calculate("1", "x1", "3")))
+        Assert.Equal({"", "", ""}, Texts("txtOne", "txtTwo", "txtThree"))
+        Assert.Equal({"FF", "80", "0A"}, Texts("txtROne", "txtRTwo", "txtRThree"))
     End Sub
 
     <Fact>
