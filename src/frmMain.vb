@@ -33,9 +33,9 @@ Public Class frmMain
             ' Each box must hold hexadecimal digits, so "FF" gives 255. Convert.ToInt32 throws on
             ' empty or non-hex text, and the error is shown as in the RGB branch.
             Try
-                txtROne.Text = Int(Convert.ToInt32(txtOne.Text, 16))
-                txtRTwo.Text = Int(Convert.ToInt32(txtTwo.Text, 16))
-                txtRThree.Text = Int(Convert.ToInt32(txtThree.Text, 16))
+                txtROne.Text = Convert.ToInt32(txtOne.Text, 16)
+                txtRTwo.Text = Convert.ToInt32(txtTwo.Text, 16)
+                txtRThree.Text = Convert.ToInt32(txtThree.Text, 16)
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
                 MessageBox.Show("The value is not hexadecimal!", "Hexadecimal error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtOne.Clear()
