@@ -103,7 +103,7 @@ Public Class frmMain
     Private Sub rdbHex_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbHex.CheckedChanged
 
         txtOne.MaxLength = 2
-        txtTwo.MaxLength = "2"
+        txtTwo.MaxLength = 2
         txtThree.MaxLength = 2
 
     End Sub
